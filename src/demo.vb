@@ -95,9 +95,9 @@ Public Class demo
         Dim Serial As Integer
         Dim MaxFN As Integer
         Dim FNS As Integer
-        Dim vFSType As String
+        Dim vFSType As String = Space(255)
         Dim drive As String
-        Dim sFileName As String
+        Dim sFileName As String = Space(255)
         drive = "C:\"
         MaxFN = 255
         Serial = 0
@@ -144,9 +144,9 @@ Public Class demo
         Dim Serial As Integer
         Dim MaxFN As Integer
         Dim FNS As Integer
-        Dim vFSType As String
+        Dim vFSType As String = Space(255)
         Dim drive As String
-        Dim sFileName As String
+        Dim sFileName As String = Space(255)
         drive = "C:\"
         MaxFN = 255
         Serial = 0
