@@ -569,6 +569,7 @@ Partial Public Class Form1
         RadioButton8.Checked = True
         card_erase.Enabled = False
         TextBox8.Enabled = False
+        Kartreader = "AC-07 LKR"
 
         '#############################################################################################
 

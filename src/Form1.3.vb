@@ -39,6 +39,7 @@ Partial Public Class Form1
         invalid_led_continue.BackColor = Color.Red : invalid_led_blank.BackColor = Color.Firebrick
         RadioButton7.Enabled = False : RadioButton8.Enabled = False : TextBox25.Enabled = False : TextBox27.Enabled = False
         card_erase.Enabled = True : TextBox8.Enabled = True : invalid_led_continue.Enabled = True : invalid_led_blank.Enabled = True
+        Kartreader = "AC-07/17 R"
         Dim myconnection As String
         Dim MyOledbConnection As OleDbConnection
         Dim myoledbcommand As OleDbCommand
@@ -113,6 +114,10 @@ Partial Public Class Form1
     ''' so the handler can accept the next frame while this one is displayed.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Mono never raises DataReceived; there the waiting bytes are handed to its handler from here.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso sp.IsOpen AndAlso sp.BytesToRead > 0 Then
+            sp_DataReceived(sp, Nothing)
+        End If
         If geldimi = True Then
             geldimi = False
             ' A pending baud rate change is recorded only if the reader answered with code 56. Any
@@ -243,9 +248,12 @@ Partial Public Class Form1
                 ' Code 56 acknowledges the last command, so the command buttons are enabled again.
                 valid_led_sn.Enabled = True : valid_led_msn.Enabled = True : invalid_led_sn.Enabled = True : invalid_led_msn.Enabled = True : relay_set_sn.Enabled = True : buzzer_set_msn.Enabled = True : valid_led_continue.Enabled = True : valid_led_blank.Enabled = True : invalid_led_continue.Enabled = True : invalid_led_blank.Enabled = True : relay_set_continue.Enabled = True
                 relay_down.Enabled = True : valid_voice.Enabled = True : invalid_voice.Enabled = True : disable_read_card.Enabled = True : enable_read_card.Enabled = True : card_record.Enabled = True
-                ' Single-card erase is enabled only for the AC-07/17 R model.
+                ' Single-card erase is enabled only for the AC-07/17 R model, the LCD buttons only for
+                ' the AC-07 LKR.
                 If Kartreader = "AC-07/17 R" Then
                     card_erase.Enabled = True
+                Else
+                    Button22.Enabled = True : Button23.Enabled = True : Button24.Enabled = True : Button25.Enabled = True : Button26.Enabled = True : Button27.Enabled = True : Button28.Enabled = True
                 End If
                 erase_all_card.Enabled = True
                 led31.Visible = False : led30.Visible = True
@@ -303,13 +311,7 @@ Partial Public Class Form1
                 End If
             End If
         ElseIf a2 = "57" Then
-            valid_led_sn.Enabled = True : valid_led_msn.Enabled = True : invalid_led_sn.Enabled = True : invalid_led_msn.Enabled = True : relay_set_sn.Enabled = True : buzzer_set_msn.Enabled = True : valid_led_continue.Enabled = True : valid_led_blank.Enabled = True : invalid_led_continue.Enabled = True : invalid_led_blank.Enabled = True : relay_set_continue.Enabled = True
-            relay_down.Enabled = True : valid_voice.Enabled = True : invalid_voice.Enabled = True : read_sabotage.Enabled = True : read_mag_contact.Enabled = True
-            led30.Visible = False : led31.Visible = True : disable_read_card.Enabled = True : enable_read_card.Enabled = True : card_record.Enabled = True
-            If Kartreader = "AC-07/17 R" Then
-                card_erase.Enabled = True
-            End If
-            erase_all_card.Enabled = True
+            KomutButonlariniAc()
             If DilSecimi = 1 Then
                 TextBox24.Text = "Gönderilen Data Red Edildi"
             ElseIf DilSecimi = 3 Then
@@ -327,6 +329,21 @@ Partial Public Class Form1
                 TextBox24.Text = "Addressing Card Reader"
             End If
         End If
+    End Sub
+    ''' <summary>
+    ''' Enables the command buttons again and shows led31 instead of led30, after a rejected
+    ''' command (57) or one that got no answer (Timer3).
+    ''' </summary>
+    Sub KomutButonlariniAc()
+        valid_led_sn.Enabled = True : valid_led_msn.Enabled = True : invalid_led_sn.Enabled = True : invalid_led_msn.Enabled = True : relay_set_sn.Enabled = True : buzzer_set_msn.Enabled = True : valid_led_continue.Enabled = True : valid_led_blank.Enabled = True : invalid_led_continue.Enabled = True : invalid_led_blank.Enabled = True : relay_set_continue.Enabled = True
+        relay_down.Enabled = True : valid_voice.Enabled = True : invalid_voice.Enabled = True : read_sabotage.Enabled = True : read_mag_contact.Enabled = True
+        led30.Visible = False : led31.Visible = True : disable_read_card.Enabled = True : enable_read_card.Enabled = True : card_record.Enabled = True
+        If Kartreader = "AC-07/17 R" Then
+            card_erase.Enabled = True
+        Else
+            Button22.Enabled = True : Button23.Enabled = True : Button24.Enabled = True : Button25.Enabled = True : Button26.Enabled = True : Button27.Enabled = True : Button28.Enabled = True
+        End If
+        erase_all_card.Enabled = True
     End Sub
     ''' <summary>
     ''' Builds the card number big-endian from bytes 3 to 6 of the received buffer and writes it to

@@ -63,4 +63,43 @@ Partial Public Class Form1
             led32.Visible = False : led33.Visible = True
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The time of a timed command is up: its indicator goes out (for the relay, PictureBox4 gives
+    ''' way to PictureBox5 again).
+    ''' </summary>
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Timer2.Enabled = False
+        If hangibuton = 1 Then
+            led1.Visible = False
+        ElseIf hangibuton = 2 Then
+            led2.Visible = False
+        ElseIf hangibuton = 3 Then
+            led3.Visible = False
+        ElseIf hangibuton = 4 Then
+            led4.Visible = False
+        ElseIf hangibuton = 5 Then
+            PictureBox4.Visible = False : PictureBox5.Visible = True
+        ElseIf hangibuton = 6 Then
+            led6.Visible = False
+        ElseIf hangibuton = 13 Then
+            led13.Visible = False
+        ElseIf hangibuton = 14 Then
+            led14.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' No answer came within Timer3's interval after a command was sent.
+    ''' </summary>
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+        Timer3.Enabled = False
+        gittimi = False
+        KomutButonlariniAc()
+        If DilSecimi = 1 Then
+            TextBox24.Text = "Kart Okuyucu Cevap Vermedi"
+        ElseIf DilSecimi = 3 Then
+            TextBox24.Text = "Card Reader Did Not Answer"
+        End If
+    End Sub
 End Class
