@@ -248,13 +248,7 @@ Partial Public Class Form1
                 ' Code 56 acknowledges the last command, so the command buttons are enabled again.
                 valid_led_sn.Enabled = True : valid_led_msn.Enabled = True : invalid_led_sn.Enabled = True : invalid_led_msn.Enabled = True : relay_set_sn.Enabled = True : buzzer_set_msn.Enabled = True : valid_led_continue.Enabled = True : valid_led_blank.Enabled = True : invalid_led_continue.Enabled = True : invalid_led_blank.Enabled = True : relay_set_continue.Enabled = True
                 relay_down.Enabled = True : valid_voice.Enabled = True : invalid_voice.Enabled = True : disable_read_card.Enabled = True : enable_read_card.Enabled = True : card_record.Enabled = True
-                ' Single-card erase is enabled only for the AC-07/17 R model, the LCD buttons only for
-                ' the AC-07 LKR.
-                If Kartreader = "AC-07/17 R" Then
-                    card_erase.Enabled = True
-                Else
-                    Button22.Enabled = True : Button23.Enabled = True : Button24.Enabled = True : Button25.Enabled = True : Button26.Enabled = True : Button27.Enabled = True : Button28.Enabled = True
-                End If
+                ModelButonlariniAc()
                 erase_all_card.Enabled = True
                 led31.Visible = False : led30.Visible = True
                 If DilSecimi = 1 Then
@@ -338,12 +332,19 @@ Partial Public Class Form1
         valid_led_sn.Enabled = True : valid_led_msn.Enabled = True : invalid_led_sn.Enabled = True : invalid_led_msn.Enabled = True : relay_set_sn.Enabled = True : buzzer_set_msn.Enabled = True : valid_led_continue.Enabled = True : valid_led_blank.Enabled = True : invalid_led_continue.Enabled = True : invalid_led_blank.Enabled = True : relay_set_continue.Enabled = True
         relay_down.Enabled = True : valid_voice.Enabled = True : invalid_voice.Enabled = True : read_sabotage.Enabled = True : read_mag_contact.Enabled = True
         led30.Visible = False : led31.Visible = True : disable_read_card.Enabled = True : enable_read_card.Enabled = True : card_record.Enabled = True
+        ModelButonlariniAc()
+        erase_all_card.Enabled = True
+    End Sub
+    ''' <summary>
+    ''' Single-card erase is enabled only for the AC-07/17 R model, the LCD buttons only for the
+    ''' AC-07 LKR.
+    ''' </summary>
+    Sub ModelButonlariniAc()
         If Kartreader = "AC-07/17 R" Then
             card_erase.Enabled = True
         Else
             Button22.Enabled = True : Button23.Enabled = True : Button24.Enabled = True : Button25.Enabled = True : Button26.Enabled = True : Button27.Enabled = True : Button28.Enabled = True
         End If
-        erase_all_card.Enabled = True
     End Sub
     ''' <summary>
     ''' Builds the card number big-endian from bytes 3 to 6 of the received buffer and writes it to

@@ -18,6 +18,14 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
+    ''' The command buttons, each at the place of its command number: the numbers follow the order
+    ''' of the panel, 1 valid_led_sn to 28 Button28.
+    ''' </summary>
+    Function KomutDugmeleri() As Button()
+        Return {Nothing, valid_led_sn, valid_led_msn, invalid_led_sn, invalid_led_msn, relay_set_sn, buzzer_set_msn, valid_led_continue, valid_led_blank, invalid_led_continue, invalid_led_blank, relay_set_continue, relay_down, valid_voice, invalid_voice, read_mag_contact, read_sabotage, disable_read_card, enable_read_card, card_record, card_erase, erase_all_card, Button22, Button23, Button24, Button25, Button26, Button27, Button28}
+    End Function
+
+    ''' <summary>
     ''' Sends one frame to the reader: address, command, d1 to d5 and a checksum, the sum of the
     ''' first seven bytes Mod 256. An address that is not 0 to 255 is refused and nothing is sent.
     ''' The eight bytes are shown in decimal (RadioButton3) or hex (RadioButton4), the command in
@@ -47,13 +55,11 @@ Partial Public Class Form1
                 kutular(k).Text = Decimal_to_Hex(cerceve(k))
             End If
         Next
-        ' Command numbers follow the order of the panel's buttons, so each button's caption names
-        ' its command in the form's language.
-        Dim dugmeler() As Button = {Nothing, valid_led_sn, valid_led_msn, invalid_led_sn, invalid_led_msn, relay_set_sn, buzzer_set_msn, valid_led_continue, valid_led_blank, invalid_led_continue, invalid_led_blank, relay_set_continue, relay_down, valid_voice, invalid_voice, read_mag_contact, read_sabotage, disable_read_card, enable_read_card, card_record, card_erase, erase_all_card, Button22, Button23, Button24, Button25, Button26, Button27, Button28}
+        ' Each button's caption names its command in the form's language.
         If komut = 170 Then
             giden_data_islem.Text = btnManuelAdres.Text
         Else
-            giden_data_islem.Text = komut & " - " & dugmeler(komut).Text
+            giden_data_islem.Text = komut & " - " & KomutDugmeleri()(komut).Text
         End If
 
         Try

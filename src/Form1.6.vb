@@ -32,12 +32,12 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub relay_set_continue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles relay_set_continue.Click
-        KomutGonder(relay_set_continue, 11, "1", "1", "1", "1", "1")
-    End Sub
-
-    Private Sub relay_down_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles relay_down.Click
-        KomutGonder(relay_down, 12, "1", "1", "1", "1", "1")
+    ''' <summary>
+    ''' The commands that take no input: the command number is the button's place in
+    ''' KomutDugmeleri, and the unused places carry "1" as in the handlers of Form1.4.vb.
+    ''' </summary>
+    Private Sub DuzKomut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles relay_set_continue.Click, relay_down.Click, invalid_voice.Click, read_mag_contact.Click, read_sabotage.Click, disable_read_card.Click, enable_read_card.Click, erase_all_card.Click, Button22.Click, Button23.Click, Button24.Click, Button28.Click
+        KomutGonder(sender, Array.IndexOf(KomutDugmeleri(), sender), "1", "1", "1", "1", "1")
     End Sub
 
     ''' <summary>
@@ -46,26 +46,6 @@ Partial Public Class Form1
     Private Sub valid_voice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles valid_voice.Click
         timerinterval = 1000
         KomutGonder(valid_voice, 13, "1", "1", "1", "1", "1")
-    End Sub
-
-    Private Sub invalid_voice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles invalid_voice.Click
-        KomutGonder(invalid_voice, 14, "1", "1", "1", "1", "1")
-    End Sub
-
-    Private Sub read_mag_contact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles read_mag_contact.Click
-        KomutGonder(read_mag_contact, 15, "1", "1", "1", "1", "1")
-    End Sub
-
-    Private Sub read_sabotage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles read_sabotage.Click
-        KomutGonder(read_sabotage, 16, "1", "1", "1", "1", "1")
-    End Sub
-
-    Private Sub disable_read_card_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles disable_read_card.Click
-        KomutGonder(disable_read_card, 17, "1", "1", "1", "1", "1")
-    End Sub
-
-    Private Sub enable_read_card_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles enable_read_card.Click
-        KomutGonder(enable_read_card, 18, "1", "1", "1", "1", "1")
     End Sub
 
     ''' <summary>
@@ -112,22 +92,6 @@ Partial Public Class Form1
         If KartNoOku(TextBox8, kartNo) Then
             KomutGonder(card_erase, 20, kartNo >> 24, (kartNo >> 16) And 255, (kartNo >> 8) And 255, kartNo And 255, 1)
         End If
-    End Sub
-
-    Private Sub erase_all_card_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles erase_all_card.Click
-        KomutGonder(erase_all_card, 21, "1", "1", "1", "1", "1")
-    End Sub
-
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
-        KomutGonder(Button22, 22, "1", "1", "1", "1", "1")
-    End Sub
-
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
-        KomutGonder(Button23, 23, "1", "1", "1", "1", "1")
-    End Sub
-
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
-        KomutGonder(Button24, 24, "1", "1", "1", "1", "1")
     End Sub
 
     ''' <summary>
@@ -196,10 +160,6 @@ Partial Public Class Form1
             Next
             KomutGonder(Button27, 27, kod(0), kod(1), kod(2), kod(3), kod(4))
         End If
-    End Sub
-
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
-        KomutGonder(Button28, 28, "1", "1", "1", "1", "1")
     End Sub
 
     ''' <summary>
