@@ -78,19 +78,13 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' The card number goes big-endian in d1 to d4. Example: 66051 (hex 10203) gives 0, 1, 2, 3.
+    ''' Kart Kayıt (19) takes the card number in TextBox7, Kart Sil (20) the one in TextBox8. The
+    ''' number goes big-endian in d1 to d4. Example: 66051 (hex 10203) gives 0, 1, 2, 3.
     ''' </summary>
-    Private Sub card_record_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles card_record.Click
+    Private Sub KartKomut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles card_record.Click, card_erase.Click
         Dim kartNo As UInteger
-        If KartNoOku(TextBox7, kartNo) Then
-            KomutGonder(card_record, 19, kartNo >> 24, (kartNo >> 16) And 255, (kartNo >> 8) And 255, kartNo And 255, 1)
-        End If
-    End Sub
-
-    Private Sub card_erase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles card_erase.Click
-        Dim kartNo As UInteger
-        If KartNoOku(TextBox8, kartNo) Then
-            KomutGonder(card_erase, 20, kartNo >> 24, (kartNo >> 16) And 255, (kartNo >> 8) And 255, kartNo And 255, 1)
+        If KartNoOku(If(sender Is card_record, TextBox7, TextBox8), kartNo) Then
+            KomutGonder(sender, Array.IndexOf(KomutDugmeleri(), sender), kartNo >> 24, (kartNo >> 16) And 255, (kartNo >> 8) And 255, kartNo And 255, 1)
         End If
     End Sub
 
