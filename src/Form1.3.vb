@@ -50,10 +50,13 @@ Partial Public Class Form1
         ' The UPDATE has no WHERE clause, so every row in Options gets this CardReader value.
         myoledbcommand = New OleDbCommand("Update Options set CardReader='AC-07/17 R'", MyOledbConnection)
         MyOledbConnection.Open()
-        myoledbcommand.ExecuteNonQuery()
-        MyOledbConnection.Close()
-        MyOledbConnection.Dispose()
-        myoledbcommand.Dispose()
+        Try
+            myoledbcommand.ExecuteNonQuery()
+        Finally
+            MyOledbConnection.Close()
+            MyOledbConnection.Dispose()
+            myoledbcommand.Dispose()
+        End Try
         If DilSecimi = 1 Then
             Label25.Text = "Kart Okutulduğunda Okuyucuya Otomatik İşlem Gönderilmesi" & ControlChars.NewLine & "Örnek Olarak Onay Sesi Çaldırılır "
         ElseIf DilSecimi = 3 Then
@@ -72,10 +75,14 @@ Partial Public Class Form1
             Exit Sub
         End If
         Dim msg As Integer = sp.BytesToRead
+        ' A frame is 8 bytes, a card with its PIN 16. Fewer stay in the port until the rest has
+        ' come, and only one frame (or pair) is read, so the bytes after it wait for the next read.
+        If msg < 8 Then
+            Exit Sub
+        End If
+        msg = If(msg >= 16, 16, 8)
         ' ReDim gives msg + 1 elements. Only the first msg are filled.
         ReDim bytes(msg)
-        ' Everything available is read at once. Reads of any length other than 8 or 16 are
-        ' consumed and dropped without setting geldimi.
         sp.Read(bytes, 0, msg)
         If msg = 8 Then
             ' An 8-byte frame is kept only when its second byte is 50 or more. Lower values are
@@ -110,8 +117,8 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Polls on the UI thread for a frame published by sp_DataReceived. The flag is cleared first
-    ''' so the handler can accept the next frame while this one is displayed.
+    ''' Polls on the UI thread for a frame published by sp_DataReceived. The flag is cleared only
+    ''' when this frame has been displayed, so the handler does not overwrite it meanwhile.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Mono never raises DataReceived; there the waiting bytes are handed to its handler from here.
@@ -119,7 +126,6 @@ Partial Public Class Form1
             sp_DataReceived(sp, Nothing)
         End If
         If geldimi = True Then
-            geldimi = False
             ' A pending baud rate change is recorded only if the reader answered with code 56. Any
             ' other reply drops the pending change without recording it.
             If Ports.BoutrateChange = True Then
@@ -162,7 +168,7 @@ Partial Public Class Form1
                 End If
                 ' Code 51 in the first frame carries the card number in its bytes 3 to 6.
                 If a2 = 51 Then
-                    KartNoHesaplama(a3, a4, a5, a6)
+                    KartNoHesaplama(a4, a5, a6, a7)
                     If CheckBox1.Checked = True Then
                         ' With CheckBox1 checked, every card read automatically sends command 13
                         ' back to the reader at the displayed address.
@@ -170,6 +176,7 @@ Partial Public Class Form1
                     End If
                 End If
                 ' Returning here skips the single-frame display and status handling below.
+                geldimi = False
                 Exit Sub
             End If
             If RadioButton5.Checked = True Then
@@ -207,7 +214,7 @@ Partial Public Class Form1
                 End If
 
                 If a2 = 51 Then
-                    KartNoHesaplama(a3, a4, a5, a6)
+                    KartNoHesaplama(a4, a5, a6, a7)
                     If CheckBox1.Checked = True Then
                         Gönder(txtAdres.Text, 13, 1, 1, 1, 1, 1)
                     End If
@@ -303,25 +310,26 @@ Partial Public Class Form1
                     ElseIf hangibuton = 24 Then
                     End If
                 End If
+            ElseIf a2 = "57" Then
+                KomutButonlariniAc()
+                If DilSecimi = 1 Then
+                    TextBox24.Text = "Gönderilen Data Red Edildi"
+                ElseIf DilSecimi = 3 Then
+                    TextBox24.Text = "All Data İnput İs Rejected"
+                End If
+            ElseIf a2 = "58" Then
+                valid_led_sn.Enabled = True : valid_led_msn.Enabled = True : invalid_led_sn.Enabled = True : invalid_led_msn.Enabled = True : relay_set_sn.Enabled = True : buzzer_set_msn.Enabled = True : valid_led_continue.Enabled = True : valid_led_blank.Enabled = True : invalid_led_continue.Enabled = True : invalid_led_blank.Enabled = True : relay_set_continue.Enabled = True
+                relay_down.Enabled = True : valid_voice.Enabled = True : invalid_voice.Enabled = True : read_sabotage.Enabled = True : read_mag_contact.Enabled = True
+                led30.Visible = False : led31.Visible = True : disable_read_card.Enabled = True : enable_read_card.Enabled = True : card_record.Enabled = True : card_erase.Enabled = True
+                erase_all_card.Enabled = True
+            ElseIf (a1 = 170) And (a2 = 170) Then
+                If DilSecimi = 1 Then
+                    TextBox24.Text = "Kart Okuyucu Adresle."
+                ElseIf DilSecimi = 3 Then
+                    TextBox24.Text = "Addressing Card Reader"
+                End If
             End If
-        ElseIf a2 = "57" Then
-            KomutButonlariniAc()
-            If DilSecimi = 1 Then
-                TextBox24.Text = "Gönderilen Data Red Edildi"
-            ElseIf DilSecimi = 3 Then
-                TextBox24.Text = "All Data İnput İs Rejected"
-            End If
-        ElseIf a2 = "58" Then
-            valid_led_sn.Enabled = True : valid_led_msn.Enabled = True : invalid_led_sn.Enabled = True : invalid_led_msn.Enabled = True : relay_set_sn.Enabled = True : buzzer_set_msn.Enabled = True : valid_led_continue.Enabled = True : valid_led_blank.Enabled = True : invalid_led_continue.Enabled = True : invalid_led_blank.Enabled = True : relay_set_continue.Enabled = True
-            relay_down.Enabled = True : valid_voice.Enabled = True : invalid_voice.Enabled = True : read_sabotage.Enabled = True : read_mag_contact.Enabled = True
-            led30.Visible = False : led31.Visible = True : disable_read_card.Enabled = True : enable_read_card.Enabled = True : card_record.Enabled = True : card_erase.Enabled = True
-            erase_all_card.Enabled = True
-        ElseIf (a1 = 170) And (a2 = 170) Then
-            If DilSecimi = 1 Then
-                TextBox24.Text = "Kart Okuyucu Adresle."
-            ElseIf DilSecimi = 3 Then
-                TextBox24.Text = "Addressing Card Reader"
-            End If
+            geldimi = False
         End If
     End Sub
     ''' <summary>
@@ -347,18 +355,18 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Builds the card number big-endian from bytes 3 to 6 of the received buffer and writes it to
-    ''' both TextBox7 and TextBox8.
+    ''' Builds the card number big-endian from the four bytes it is given (bytes 3 to 6 of the frame)
+    ''' and writes it to both TextBox7 and TextBox8.
     ''' </summary>
     Function KartNoHesaplama(ByVal byte4 As Integer, ByVal byte5 As Integer, ByVal byte6 As Integer, ByVal byte7 As Integer) As String
         If rdbKayitDec.Checked = True Then
             ' The Double factors prevent Integer overflow, since 255 * 16777216 exceeds
             ' Integer.MaxValue. Example: bytes 0, 1, 2, 3 give 65536 + 512 + 3 = 66051.
-            TextBox7.Text = (bytes(3) * 16777216.0) + (bytes(4) * 65536.0) + (bytes(5) * 256.0) + (bytes(6) * 1.0)
-            TextBox8.Text = (bytes(3) * 16777216.0) + (bytes(4) * 65536.0) + (bytes(5) * 256.0) + (bytes(6) * 1.0)
+            TextBox7.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + (byte7 * 1.0)
+            TextBox8.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + (byte7 * 1.0)
         ElseIf rdbKayitHec.Checked = True Then
-            TextBox7.Text = (bytes(3) * 16777216.0) + (bytes(4) * 65536.0) + (bytes(5) * 256.0) + (bytes(6) * 1.0)
-            TextBox8.Text = (bytes(3) * 16777216.0) + (bytes(4) * 65536.0) + (bytes(5) * 256.0) + (bytes(6) * 1.0)
+            TextBox7.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + (byte7 * 1.0)
+            TextBox8.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + (byte7 * 1.0)
             ' In hex mode the decimal result is computed first and then passed through
             ' Decimal_to_Hex.
             TextBox7.Text = Decimal_to_Hex(TextBox7.Text)

@@ -165,6 +165,13 @@ Public Class ReaderLine
         reader.StandardInput.Flush()
     End Sub
 
+    ''' <summary>Puts the bytes on the line in one write, as the reader sends them.</summary>
+    Public Sub Send(ByVal ParamArray bytes() As Byte)
+        Using line As New FileStream(Port & ".reader", FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
+            line.Write(bytes, 0, bytes.Length)
+        End Using
+    End Sub
+
     ''' <summary>What the reader printed: the frames it received (&lt;-) and sent (-&gt;).</summary>
     Public ReadOnly Property Lines As List(Of String)
         Get

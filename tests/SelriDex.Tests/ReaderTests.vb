@@ -90,6 +90,31 @@ Public Class ReaderTests
         Assert.True(WaitFor(Function() panel.TextBox24.Text = "Gönderilen Data Red Edildi"))
         Assert.True(panel.led31.Visible)
         Assert.Equal("1 57 0 0 0 0 0 58", Received(panel))
+
+        ' The rejection is taken once: a later command that gets no answer waits for Timer3.
+        panel.txtAdres.Text = "2"
+        panel.valid_led_continue.PerformClick()
+        Assert.True(WaitFor(Function() panel.valid_led_continue.Enabled))
+        Assert.Equal("Kart Okuyucu Cevap Vermedi", panel.TextBox24.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FramesAreTakenWholeHoweverTheirBytesArrive()
+        ' A frame in two parts.
+        line.Send(1, 51, 0, 0, 1)
+        WaitFor(Function() False, 300)
+        line.Send(2, 3, 58)
+        Assert.True(WaitFor(Function() panel.TextBox7.Text = "66051"))
+
+        ' A frame with the start of the next one, whose rest comes later.
+        line.Send(1, 52, 0, 0, 0, 0, 0, 53, 1, 53, 0)
+        Assert.True(WaitFor(Function() panel.TextBox24.Text = "Manyetik Kontak Açıldı"))
+        line.Send(0, 0, 0, 0, 54)
+        Assert.True(WaitFor(Function() panel.TextBox24.Text = "Manyetik Kontak Kapandı"))
+
+        ' Sixteen bytes whose first frame is not kept: the card number comes from the second.
+        line.Send(1, 0, 0, 0, 0, 0, 0, 1, 1, 51, 0, 0, 0, 1, 0, 53)
+        Assert.True(WaitFor(Function() panel.TextBox7.Text = "256"))
     End Sub
 
     <Fact>
