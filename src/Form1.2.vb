@@ -46,7 +46,7 @@ Partial Public Class Form1
         Dim vt As String
         Dim DeviceBaundRate As Integer
         ' There is room for eight lines only. A ninth line in GENERALS.INI indexes past the array
-        ' and throws, and Load has no handler around this read.
+        ' and throws, and Load has no handler around this read (the file is still closed).
         Dim kart_veri(7) As String
         Dim dosya As FileStream
         Dim okuyucu As StreamReader
@@ -61,12 +61,15 @@ Partial Public Class Form1
         dosya = New System.IO.FileStream(dosyaninyeri, IO.FileMode.Open)
         okuyucu = New System.IO.StreamReader(dosya)
 
-        While okuyucu.Peek <> -1
-            kart_veri(kontrol) = okuyucu.ReadLine
-            kontrol = kontrol + 1
-        End While
-        okuyucu.Close()
-        dosya.Close()
+        Try
+            While okuyucu.Peek <> -1
+                kart_veri(kontrol) = okuyucu.ReadLine
+                kontrol = kontrol + 1
+            End While
+        Finally
+            okuyucu.Close()
+            dosya.Close()
+        End Try
         Dim regex As String
         regex = kart_veri(0)
         ' The first INI line must contain "{". The language code is the one character after it, so
@@ -101,6 +104,10 @@ Partial Public Class Form1
 
 
         rdbKayitDec.Checked = True
+        ' The captions of the language come before the model click below, so that the LCD captions
+        ' that ToolStripButton6_Click puts on valid_led_sn, valid_led_continue and valid_led_blank
+        ' stay.
+        DilAyarları()
         Try
             ' This is an exact string match. That model always gets 2400 baud whatever Options
             ' holds. Any other model takes the stored rate and the LCD layout.
@@ -128,10 +135,6 @@ Partial Public Class Form1
                 MessageBox.Show("This Port is Used For Other !", "WARNING", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         End Try
-        ' This runs after the model button click above. For codes 1 and 3 it replaces the LCD
-        ' captions that ToolStripButton6_Click put on valid_led_sn, valid_led_continue and
-        ' valid_led_blank with the LED captions.
-        DilAyarları()
         ' The timer is enabled even when the port failed to open.
         Timer1.Enabled = True
         RadioButton3.Checked = True
@@ -205,7 +208,7 @@ Partial Public Class Form1
             invalid_led_msn.Text = "Lighten Invalid Led"
             relay_set_sn.Text = "Pull Relay"
             buzzer_set_msn.Text = "Ring Buzzer"
-            valid_led_continue.Text = "Lighten Valid Led"""
+            valid_led_continue.Text = "Lighten Valid Led"
             valid_led_blank.Text = "Set Valid Led "
             invalid_led_continue.Text = "Lighten Invalid Led"
             invalid_led_blank.Text = "Set Invalid Led"
@@ -578,19 +581,23 @@ Partial Public Class Form1
 
         Dim baglanti As OleDbConnection = New OleDbConnection(vt)
         ' There is no Where clause, so every row of Options gets this model, and Load reads it
-        ' back from the last row. Database errors are not caught in this handler.
+        ' back from the last row. Database errors are not caught in this handler, but the
+        ' connection is closed.
         Dim sorgu As OleDbCommand = New OleDbCommand("Update Options set CardReader='AC-07 LKR'", baglanti)
         baglanti.Open()
-        sorgu.ExecuteNonQuery()
-        baglanti.Close()
-        baglanti.Dispose()
-        sorgu.Dispose()
+        Try
+            sorgu.ExecuteNonQuery()
+        Finally
+            baglanti.Close()
+            baglanti.Dispose()
+            sorgu.Dispose()
+        End Try
 
 
         '#############################################################################################
         If (DilSecimi = 1) Then
             Label25.Text = "Kart Okutulduğunda Okuyucuya Otomatik İşlem Gönderilmesi" & vbCrLf & "Örnek Olarak Onay Sesi Çaldırılır "
-        ElseIf (DilSecimi = 1) Then
+        ElseIf (DilSecimi = 3) Then
             Label25.Text = "When Time Proksimity Card Reading Aoto Respons" & vbCrLf & "Example Set Okey Buzzer"
         End If
     End Sub

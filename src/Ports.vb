@@ -14,9 +14,12 @@ Module Ports
         Dim sorgu As OleDbCommand = New OleDbCommand("Update Options set BaudRate=?", baglanti)
         sorgu.Parameters.AddWithValue("BaudRate", Form1.sp.BaudRate)
         baglanti.Open()
-        sorgu.ExecuteNonQuery()
-        baglanti.Close()
-        baglanti.Dispose()
-        sorgu.Dispose()
+        Try
+            sorgu.ExecuteNonQuery()
+        Finally
+            baglanti.Close()
+            baglanti.Dispose()
+            sorgu.Dispose()
+        End Try
     End Sub
 End Module

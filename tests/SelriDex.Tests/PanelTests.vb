@@ -11,6 +11,7 @@ Public Class PanelTests
         Assert.Equal({"WARNING|This Port is Used For Other !"}, OpenPanel(panel))
         Assert.Equal(3, panel.DilSecimi)
         Assert.Equal("Lighten Invalid Led", panel.invalid_led_sn.Text)
+        Assert.Equal("Lighten LCD LED", panel.valid_led_sn.Text)
         Assert.Equal("AC-07 LKR", panel.Kartreader)
         Assert.Equal(9600, panel.sp.BaudRate)
         Assert.True(panel.Button22.Enabled)
