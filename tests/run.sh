@@ -11,7 +11,9 @@ cd tests/SelriDex.Tests/bin/Release/net48
 export MONO_IOMAP=all MONO_CONFIG="$ROOT/stubs/mono-pty.config"
 log=$(mktemp)
 set +e
-xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe SelriDex.Tests.dll -noshadow -parallel none 2>&1 | tee "$log"
+# No test AppDomain: unloading one once made libgdiplus free a font twice, and Mono's crash report
+# then hung; the timeout ends any such hang.
+timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe SelriDex.Tests.dll -noshadow -parallel none -appdomains denied 2>&1 | tee "$log"
 status=${PIPESTATUS[0]}
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$log" |
     while read -r total errors failed skipped; do
