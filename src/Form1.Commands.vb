@@ -2,8 +2,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The demo check of the command handlers, with the same messages as those in Form1.4.vb:
-    ''' True, after the message, while the program runs as a demo.
+    ''' The demo check of the command handlers, with the same messages as those in
+    ''' Form1.OutputCommands.vb: True, after the message, while the program runs as a demo.
     ''' </summary>
     Private Function DemoMu() As Boolean
         If demo.Demomu_kontrol <> True Then
@@ -34,7 +34,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The commands that take no input: the command number is the button's place in
-    ''' KomutDugmeleri, and the unused places carry "1" as in the handlers of Form1.4.vb.
+    ''' KomutDugmeleri, and the unused places carry "1" as in the handlers of
+    ''' Form1.OutputCommands.vb.
     ''' </summary>
     Private Sub DuzKomut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles relay_set_continue.Click, relay_down.Click, invalid_voice.Click, read_mag_contact.Click, read_sabotage.Click, disable_read_card.Click, enable_read_card.Click, erase_all_card.Click, Button22.Click, Button23.Click, Button24.Click, Button28.Click
         KomutGonder(sender, Array.IndexOf(KomutDugmeleri(), sender), "1", "1", "1", "1", "1")
