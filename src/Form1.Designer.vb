@@ -21,8 +21,8 @@ Partial Class Form1
         Me.TextBox27 = New System.Windows.Forms.TextBox
         Me.RadioButton8 = New System.Windows.Forms.RadioButton
         Me.TextBox25 = New System.Windows.Forms.TextBox
-        Me.PictureBox4 = New System.Windows.Forms.Label
-        Me.PictureBox5 = New System.Windows.Forms.Label
+        Me.relay_set_led = New System.Windows.Forms.Label
+        Me.relay_down_led = New System.Windows.Forms.Label
         Me.GroupBox7 = New System.Windows.Forms.GroupBox
         Me.rdbKayitHec = New System.Windows.Forms.RadioButton
         Me.rdbKayitDec = New System.Windows.Forms.RadioButton
@@ -177,8 +177,8 @@ Partial Class Form1
         Me.GroupBox1.Controls.Add(Me.TextBox27)
         Me.GroupBox1.Controls.Add(Me.RadioButton8)
         Me.GroupBox1.Controls.Add(Me.TextBox25)
-        Me.GroupBox1.Controls.Add(Me.PictureBox4)
-        Me.GroupBox1.Controls.Add(Me.PictureBox5)
+        Me.GroupBox1.Controls.Add(Me.relay_set_led)
+        Me.GroupBox1.Controls.Add(Me.relay_down_led)
         Me.GroupBox1.Controls.Add(Me.GroupBox7)
         Me.GroupBox1.Controls.Add(Me.TextBox8)
         Me.GroupBox1.Controls.Add(Me.TextBox7)
@@ -363,27 +363,27 @@ Partial Class Form1
         Me.TextBox25.Size = New System.Drawing.Size(30, 20)
         Me.TextBox25.TabIndex = 282
         '
-        'PictureBox4
+        'relay_set_led
         '
-        Me.PictureBox4.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PictureBox4.BackColor = System.Drawing.SystemColors.Control
-        Me.PictureBox4.Image = My.Resources.Resources.relay1
-        Me.PictureBox4.Location = New System.Drawing.Point(264, 179)
-        Me.PictureBox4.Name = "PictureBox4"
-        Me.PictureBox4.Size = New System.Drawing.Size(66, 45)
-        Me.PictureBox4.TabIndex = 281
-        Me.PictureBox4.Visible = False
+        Me.relay_set_led.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.relay_set_led.BackColor = System.Drawing.SystemColors.Control
+        Me.relay_set_led.Image = My.Resources.Resources.relay1
+        Me.relay_set_led.Location = New System.Drawing.Point(264, 179)
+        Me.relay_set_led.Name = "relay_set_led"
+        Me.relay_set_led.Size = New System.Drawing.Size(66, 45)
+        Me.relay_set_led.TabIndex = 281
+        Me.relay_set_led.Visible = False
         '
-        'PictureBox5
+        'relay_down_led
         '
-        Me.PictureBox5.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PictureBox5.BackColor = System.Drawing.SystemColors.Control
-        Me.PictureBox5.Image = My.Resources.Resources.relay2
-        Me.PictureBox5.Location = New System.Drawing.Point(264, 153)
-        Me.PictureBox5.Name = "PictureBox5"
-        Me.PictureBox5.Size = New System.Drawing.Size(68, 46)
-        Me.PictureBox5.TabIndex = 281
-        Me.PictureBox5.Visible = False
+        Me.relay_down_led.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.relay_down_led.BackColor = System.Drawing.SystemColors.Control
+        Me.relay_down_led.Image = My.Resources.Resources.relay2
+        Me.relay_down_led.Location = New System.Drawing.Point(264, 153)
+        Me.relay_down_led.Name = "relay_down_led"
+        Me.relay_down_led.Size = New System.Drawing.Size(68, 46)
+        Me.relay_down_led.TabIndex = 281
+        Me.relay_down_led.Visible = False
         '
         'GroupBox7
         '

@@ -448,8 +448,8 @@ Partial Public Class Form1
         led30.Left = Label1.Left
         led31.Left = led30.Left
         led31.Top = led30.Top
-        PictureBox5.Top = TextBox5.Top - 5
-        PictureBox4.Top = TextBox5.Top - 5
+        relay_down_led.Top = TextBox5.Top - 5
+        relay_set_led.Top = TextBox5.Top - 5
 
         gelen_data_1.Left = giden_data_1.Left
         gelen_data_2.Left = giden_data_2.Left

@@ -278,7 +278,7 @@ Partial Public Class Form1
                     ElseIf hangibuton = 4 Then
                         led4.Visible = True : Timer2.Interval = timerinterval * sure : Timer2.Enabled = True
                     ElseIf hangibuton = 5 Then
-                        PictureBox5.Visible = False : PictureBox4.Visible = True : Timer2.Interval = timerinterval * sure : Timer2.Enabled = True
+                        relay_down_led.Visible = False : relay_set_led.Visible = True : Timer2.Interval = timerinterval * sure : Timer2.Enabled = True
                     ElseIf hangibuton = 6 Then
                         led6.Visible = True : Timer2.Interval = timerinterval * sure : Timer2.Enabled = True
                     ElseIf hangibuton = 7 Then
@@ -292,9 +292,9 @@ Partial Public Class Form1
                     ElseIf hangibuton = 10 Then
                         led9.Visible = False : led10.Visible = True
                     ElseIf hangibuton = 11 Then
-                        PictureBox5.Visible = False : PictureBox4.Visible = True
+                        relay_down_led.Visible = False : relay_set_led.Visible = True
                     ElseIf hangibuton = 12 Then
-                        PictureBox4.Visible = False : PictureBox5.Visible = True
+                        relay_set_led.Visible = False : relay_down_led.Visible = True
                     ElseIf hangibuton = 13 Then
                         led13.Visible = True : Timer2.Interval = timerinterval : Timer2.Enabled = True
                     ElseIf hangibuton = 14 Then

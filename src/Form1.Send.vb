@@ -71,8 +71,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The time of a timed command is up: its indicator goes out (for the relay, PictureBox4 gives
-    ''' way to PictureBox5 again).
+    ''' The time of a timed command is up: its indicator goes out (for the relay, relay_set_led
+    ''' gives way to relay_down_led again).
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Timer2.Enabled = False
@@ -85,7 +85,7 @@ Partial Public Class Form1
         ElseIf hangibuton = 4 Then
             led4.Visible = False
         ElseIf hangibuton = 5 Then
-            PictureBox4.Visible = False : PictureBox5.Visible = True
+            relay_set_led.Visible = False : relay_down_led.Visible = True
         ElseIf hangibuton = 6 Then
             led6.Visible = False
         ElseIf hangibuton = 13 Then

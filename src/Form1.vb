@@ -129,12 +129,8 @@ Partial Public Class Form1
     Friend WithEvents led33 As System.Windows.Forms.Label
     Friend WithEvents led32 As System.Windows.Forms.Label
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' PictureBox4 and PictureBox5 are declared as Label, so only Label members are available on
-    ''' them.
-    ''' </summary>
-    Friend WithEvents PictureBox4 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox5 As System.Windows.Forms.Label
+    Friend WithEvents relay_set_led As System.Windows.Forms.Label
+    Friend WithEvents relay_down_led As System.Windows.Forms.Label
     Friend WithEvents led15 As System.Windows.Forms.Label
     Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
     Friend WithEvents TextBox27 As System.Windows.Forms.TextBox

@@ -36,8 +36,8 @@ Public Class ReaderTests
     Public Sub TheRelayIndicatorGoesBackAfterItsTime()
         panel.TextBox5.Text = "1"
         panel.relay_set_sn.PerformClick()
-        Assert.True(WaitFor(Function() panel.PictureBox4.Visible AndAlso Not panel.PictureBox5.Visible))
-        Assert.True(WaitFor(Function() panel.PictureBox5.Visible AndAlso Not panel.PictureBox4.Visible, 3000))
+        Assert.True(WaitFor(Function() panel.relay_set_led.Visible AndAlso Not panel.relay_down_led.Visible))
+        Assert.True(WaitFor(Function() panel.relay_down_led.Visible AndAlso Not panel.relay_set_led.Visible, 3000))
     End Sub
 
     <Fact>
