@@ -47,14 +47,12 @@ Partial Public Class Form1
         Dim DeviceBaundRate As Integer
         ' There is room for eight lines only. A ninth line in GENERALS.INI indexes past the array
         ' and throws, and Load has no handler around this read (the file is still closed).
-        Dim kart_veri(7) As String
+        Dim satirlar(7) As String
         Dim dosya As FileStream
         Dim okuyucu As StreamReader
         Dim kontrol As Integer
         kontrol = 0
         EkranAyarlari()
-        Dim dilSecimiMetni As String
-        dilSecimiMetni = 0
         Dim dosyaninyeri As String
         dosyaninyeri = Application.StartupPath & "\Database\GENERALS.INI"
         ' FileMode.Open throws if GENERALS.INI is absent, and this call is outside any Try.
@@ -63,19 +61,17 @@ Partial Public Class Form1
 
         Try
             While okuyucu.Peek <> -1
-                kart_veri(kontrol) = okuyucu.ReadLine
+                satirlar(kontrol) = okuyucu.ReadLine
                 kontrol = kontrol + 1
             End While
         Finally
             okuyucu.Close()
             dosya.Close()
         End Try
-        Dim regex As String
-        regex = kart_veri(0)
         ' The first INI line must contain "{". The language code is the one character after it, so
-        ' a line "Dil{3}" gives 3. Without "{", ayirac(1) throws.
-        Dim ayirac As String() = regex.Split("{")
-        DilSecimi = Mid(ayirac(1), 1, 1)
+        ' a line "Dil{3}" gives 3. Without "{", parcalar(1) throws.
+        Dim parcalar As String() = satirlar(0).Split("{")
+        DilSecimi = Mid(parcalar(1), 1, 1)
         vt = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Database\EEP.mdb"
         Dim baglanti As OleDbConnection = New OleDbConnection(vt)
         Dim sorgu As OleDbCommand = New OleDbCommand("Select * From Options", baglanti)
