@@ -74,17 +74,17 @@ Partial Public Class Form1
         If geldimi = True Then
             Exit Sub
         End If
-        Dim msg As Integer = sp.BytesToRead
+        Dim adet As Integer = sp.BytesToRead
         ' A frame is 8 bytes, a card with its PIN 16. Fewer stay in the port until the rest has
         ' come, and only one frame (or pair) is read, so the bytes after it wait for the next read.
-        If msg < 8 Then
+        If adet < 8 Then
             Exit Sub
         End If
-        msg = If(msg >= 16, 16, 8)
-        ' ReDim gives msg + 1 elements. Only the first msg are filled.
-        ReDim bytes(msg)
-        sp.Read(bytes, 0, msg)
-        If msg = 8 Then
+        adet = If(adet >= 16, 16, 8)
+        ' ReDim gives adet + 1 elements. Only the first adet are filled.
+        ReDim bytes(adet)
+        sp.Read(bytes, 0, adet)
+        If adet = 8 Then
             ' An 8-byte frame is kept only when its second byte is 50 or more. Lower values are
             ' discarded.
             If bytes(1) < 50 Then
@@ -92,7 +92,7 @@ Partial Public Class Form1
             End If
             a1 = bytes(0) : a2 = bytes(1) : a3 = bytes(2) : a4 = bytes(3) : a5 = bytes(4) : a6 = bytes(5) : a7 = bytes(6) : a8 = bytes(7)
             geldimi = True
-        ElseIf msg = 16 Then
+        ElseIf adet = 16 Then
             If bytes(9) < 50 Then
                 Exit Sub
             End If
