@@ -272,7 +272,7 @@ Partial Public Class Form1
         ' screen gives Height 1062 and GroupBox1 1002. With 23-pixel buttons, (1002 - 667) / 32 =
         ' 10.47, so the gap is 10 pixels. A screen too short for 29 rows gives a negative gap and
         ' the buttons overlap.
-        asagikisim = asagikisim / (32)
+        asagikisim = asagikisim / 32
         valid_led_msn.Top = valid_led_sn.Bottom + asagikisim
         invalid_led_sn.Top = valid_led_msn.Bottom + asagikisim
         invalid_led_msn.Top = invalid_led_sn.Bottom + asagikisim

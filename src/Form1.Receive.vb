@@ -362,11 +362,11 @@ Partial Public Class Form1
         If rdbKayitDec.Checked = True Then
             ' The Double factors prevent Integer overflow, since 255 * 16777216 exceeds
             ' Integer.MaxValue. Example: bytes 0, 1, 2, 3 give 65536 + 512 + 3 = 66051.
-            TextBox7.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + (byte7 * 1.0)
-            TextBox8.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + (byte7 * 1.0)
+            TextBox7.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + byte7
+            TextBox8.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + byte7
         ElseIf rdbKayitHec.Checked = True Then
-            TextBox7.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + (byte7 * 1.0)
-            TextBox8.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + (byte7 * 1.0)
+            TextBox7.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + byte7
+            TextBox8.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + byte7
             ' In hex mode the decimal result is computed first and then passed through
             ' Decimal_to_Hex.
             TextBox7.Text = Decimal_to_Hex(TextBox7.Text)
