@@ -50,7 +50,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Reads the card number in a card box, in decimal (rdbKayitDec) or hex (rdbKayitHec). An empty
+    ''' Reads the card number in a card box, in decimal (rdbKayitDec) or hex (rdbKayitHex). An empty
     ''' box, or text that is not a card number from 0 to 4,294,967,295, is refused with a message.
     ''' </summary>
     Private Function KartNoOku(ByVal kutu As TextBox, ByRef kartNo As UInteger) As Boolean
@@ -63,7 +63,7 @@ Partial Public Class Form1
             End If
             Return False
         End If
-        If rdbKayitHec.Checked = True Then
+        If rdbKayitHex.Checked = True Then
             gecerli = UInteger.TryParse(kutu.Text, Globalization.NumberStyles.HexNumber, Nothing, kartNo)
         Else
             gecerli = UInteger.TryParse(kutu.Text, kartNo)

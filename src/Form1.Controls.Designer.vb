@@ -64,7 +64,7 @@ Partial Class Form1
     Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
     Friend WithEvents rdbKayitDec As System.Windows.Forms.RadioButton
-    Friend WithEvents rdbKayitHec As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbKayitHex As System.Windows.Forms.RadioButton
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents giden_data_7 As System.Windows.Forms.TextBox
 #End Region

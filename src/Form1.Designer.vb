@@ -24,7 +24,7 @@ Partial Class Form1
         Me.relay_set_led = New System.Windows.Forms.Label
         Me.relay_down_led = New System.Windows.Forms.Label
         Me.GroupBox7 = New System.Windows.Forms.GroupBox
-        Me.rdbKayitHec = New System.Windows.Forms.RadioButton
+        Me.rdbKayitHex = New System.Windows.Forms.RadioButton
         Me.rdbKayitDec = New System.Windows.Forms.RadioButton
         Me.TextBox8 = New System.Windows.Forms.TextBox
         Me.TextBox7 = New System.Windows.Forms.TextBox
@@ -387,7 +387,7 @@ Partial Class Form1
         '
         'GroupBox7
         '
-        Me.GroupBox7.Controls.Add(Me.rdbKayitHec)
+        Me.GroupBox7.Controls.Add(Me.rdbKayitHex)
         Me.GroupBox7.Controls.Add(Me.rdbKayitDec)
         Me.GroupBox7.Location = New System.Drawing.Point(241, 546)
         Me.GroupBox7.Name = "GroupBox7"
@@ -395,16 +395,16 @@ Partial Class Form1
         Me.GroupBox7.TabIndex = 261
         Me.GroupBox7.TabStop = False
         '
-        'rdbKayitHec
+        'rdbKayitHex
         '
-        Me.rdbKayitHec.AutoSize = True
-        Me.rdbKayitHec.Location = New System.Drawing.Point(65, 12)
-        Me.rdbKayitHec.Name = "rdbKayitHec"
-        Me.rdbKayitHec.Size = New System.Drawing.Size(44, 17)
-        Me.rdbKayitHec.TabIndex = 257
-        Me.rdbKayitHec.TabStop = True
-        Me.rdbKayitHec.Text = "Hex"
-        Me.rdbKayitHec.UseVisualStyleBackColor = True
+        Me.rdbKayitHex.AutoSize = True
+        Me.rdbKayitHex.Location = New System.Drawing.Point(65, 12)
+        Me.rdbKayitHex.Name = "rdbKayitHex"
+        Me.rdbKayitHex.Size = New System.Drawing.Size(44, 17)
+        Me.rdbKayitHex.TabIndex = 257
+        Me.rdbKayitHex.TabStop = True
+        Me.rdbKayitHex.Text = "Hex"
+        Me.rdbKayitHex.UseVisualStyleBackColor = True
         '
         'rdbKayitDec
         '

@@ -44,7 +44,7 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim vt As String
-        Dim DeviceBaundRate As Integer
+        Dim DeviceBaudRate As Integer
         ' There is room for eight lines only. A ninth line in GENERALS.INI indexes past the array
         ' and throws, and Load has no handler around this read (the file is still closed).
         Dim satirlar(7) As String
@@ -78,7 +78,7 @@ Partial Public Class Form1
         Dim okuma As OleDbDataReader
         Dim portadres As String
         ' Errors here are swallowed. If no row is read, portadres stays Nothing and
-        ' DeviceBaundRate stays 0, so the port setup below throws and ends in the port message.
+        ' DeviceBaudRate stays 0, so the port setup below throws and ends in the port message.
         Try
             baglanti.Open()
 
@@ -89,7 +89,7 @@ Partial Public Class Form1
 
                 portadres = okuma.Item(1).ToString
                 Kartreader = okuma.Item(2).ToString
-                DeviceBaundRate = okuma.Item(4)
+                DeviceBaudRate = okuma.Item(4)
 
             End While
         Catch ex As Exception
@@ -114,7 +114,7 @@ Partial Public Class Form1
                 ' message and skips opening the port.
                 ToolStripButton5.PerformClick()
             Else
-                sp.BaudRate = DeviceBaundRate
+                sp.BaudRate = DeviceBaudRate
                 ToolStripButton6.PerformClick()
             End If
 

@@ -128,10 +128,10 @@ Partial Public Class Form1
         If geldimi = True Then
             ' A pending baud rate change is recorded only if the reader answered with code 56. Any
             ' other reply drops the pending change without recording it.
-            If Ports.BoutrateChange = True Then
-                Ports.BoutrateChange = False
+            If Ports.BaudrateChange = True Then
+                Ports.BaudrateChange = False
                 If a2 = "56" Then
-                    Ports.boutraterecord()
+                    Ports.baudraterecord()
                 End If
             End If
             If KartKod = True Then
@@ -364,7 +364,7 @@ Partial Public Class Form1
             ' Integer.MaxValue. Example: bytes 0, 1, 2, 3 give 65536 + 512 + 3 = 66051.
             TextBox7.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + byte7
             TextBox8.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + byte7
-        ElseIf rdbKayitHec.Checked = True Then
+        ElseIf rdbKayitHex.Checked = True Then
             TextBox7.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + byte7
             TextBox8.Text = (byte4 * 16777216.0) + (byte5 * 65536.0) + (byte6 * 256.0) + byte7
             ' In hex mode the decimal result is computed first and then passed through

@@ -43,7 +43,7 @@ Public Class CommandTests
         panel.card_record.PerformClick()
         Assert.Equal("1 19 0 1 2 3 1 27", Sent(panel))
 
-        panel.rdbKayitHec.Checked = True
+        panel.rdbKayitHex.Checked = True
         panel.TextBox8.Text = "A0B0C0D0"
         panel.card_erase.PerformClick()
         Assert.Equal("1 20 160 176 192 208 1 246", Sent(panel))

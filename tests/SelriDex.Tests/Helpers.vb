@@ -24,7 +24,7 @@ Public MustInherit Class ProgramTest
         Environment.SetEnvironmentVariable("OLEDB_DRIVE_C", licence)
         SetLanguage(1)
         SetOptions(NoPort, "AC-07/17 R", 9600)
-        SelriDex.Ports.BoutrateChange = False
+        SelriDex.Ports.BaudrateChange = False
     End Sub
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose

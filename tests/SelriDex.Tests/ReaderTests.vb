@@ -48,7 +48,7 @@ Public Class ReaderTests
         Assert.Equal("1 51 0 0 1 2 3 58", Received(panel))
         Assert.Equal("Kart Okutuldu", panel.TextBox24.Text)
 
-        panel.rdbKayitHec.Checked = True
+        panel.rdbKayitHex.Checked = True
         panel.RadioButton6.Checked = True
         line.Say("card 4294967295")
         Assert.True(WaitFor(Function() panel.TextBox7.Text = "FFFFFFFF"))
@@ -119,9 +119,9 @@ Public Class ReaderTests
 
     <Fact>
     Public Sub AnAcceptedBaudRateChangeIsSavedInOptions()
-        SelriDex.Ports.BoutrateChange = True
+        SelriDex.Ports.BaudrateChange = True
         panel.valid_led_continue.PerformClick()
-        Assert.True(WaitFor(Function() Not SelriDex.Ports.BoutrateChange))
+        Assert.True(WaitFor(Function() Not SelriDex.Ports.BaudrateChange))
         Assert.Equal(2400L, Sql(OptionsDb, "select BaudRate from Options"))
     End Sub
 End Class
